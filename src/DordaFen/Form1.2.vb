@@ -1,0 +1,194 @@
+Option Explicit On
+Imports System.Runtime.InteropServices
+Imports System.ComponentModel
+Imports System.Media
+Imports Microsoft.Win32
+Imports System.Net
+Imports System.IO
+Imports System.IO.IsolatedStorage
+
+
+Namespace DordaFen
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Private Shared ReadOnly FindHexRLD As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
+
+    Private Shared ReadOnly ReplaceHexRLD As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
+
+    ''' <summary>
+    ''' This pattern holds the same bytes as ReplaceHexRLD, and ReplaceHexRLE holds the same bytes
+    ''' as FindHexRLD, so each pair swaps the other's bytes back.
+    ''' </summary>
+    Private Shared ReadOnly FindHexRLE As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
+
+    Private Shared ReadOnly ReplaceHexRLE As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
+
+    ''' <summary>
+    ''' Any exception from the request, the read or the ping lands in the Catch block and shows
+    ''' PictureBox5 instead of a version indicator.
+    ''' </summary>
+    Public Sub checkforupdates()
+
+
+        Try
+            Dim request As HttpWebRequest = WebRequest.Create("http://updates.example/PATCH2017.txt")
+            Dim response As HttpWebResponse = request.GetResponse()
+            Dim strm As StreamReader = New StreamReader(response.GetResponseStream)
+            Dim webversion As String = strm.ReadToEnd
+            Dim appversion As String = Application.ProductVersion
+            FlatLabel5.Text = appversion.ToString
+            FlatLabel6.Text = webversion.ToString
+            ' The indicators show only when this ping succeeds. If the web version sorts below the
+            ' local one, neither picture is shown.
+            If My.Computer.Network.Ping("www.google.com") Then
+                If FlatLabel6.Text > FlatLabel5.Text Then
+                    PictureBox8.Show()
+                ElseIf FlatLabel6.Text = FlatLabel5.Text Then
+                    PictureBox9.Show()
+                End If
+            End If
+        Catch ex As Exception
+            PictureBox5.Show()
+        End Try
+
+    End Sub
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Setting this first means the label shows the local version even if the request below
+        ' throws before it reaches the label.
+        FlatLabel5.Text = Application.ProductVersion
+        checkforupdates()
+    End Sub
+
+    Private Shared Function DPRLD(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
+        ' Checking the bounds first keeps the loop from indexing past the end. For example, with a
+        ' 10-byte sequence and a 6-byte pattern, position 5 gives 11 > 10 and returns False, while
+        ' position 4 checks bytes 4 to 9.
+        If position + FindHexRLD.Length > sequence.Length Then
+            Return False
+        End If
+        Dim i As Integer = 0
+        For i = 0 To FindHexRLD.Length - 1 Step +1
+            If Not FindHexRLD(i) = sequence(position + i) Then
+                Return False
+            End If
+        Next i
+        Return True
+    End Function
+    Private Shared Function DPRLE(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
+        ' Checking the bounds first keeps the loop from indexing past the end, so a position too
+        ' close to the end returns False.
+        If position + FindHexRLE.Length > sequence.Length Then
+            Return False
+        End If
+        Dim i As Integer = 0
+        For i = 0 To FindHexRLE.Length - 1 Step +1
+            If Not FindHexRLE(i) = sequence(position + i) Then
+                Return False
+            End If
+        Next i
+        Return True
+    End Function
+    Private Sub FlatButton2_Click(sender As Object, e As EventArgs) Handles FlatButton2.Click
+        ' A bare file name resolves against the process working directory, which can differ from
+        ' Application.StartupPath.
+        System.Diagnostics.Process.Start("CALROLIA2017.exe")
+    End Sub
+
+    Private Sub FlatButton3_Click(sender As Object, e As EventArgs)
+        System.Diagnostics.Process.Start("Settings.exe")
+    End Sub
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://patchsite.example")
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        System.Diagnostics.Process.Start("http://patchsite.example")
+    End Sub
+
+    Private Sub FlatButton10_Click(sender As Object, e As EventArgs) Handles FlatButton10.Click
+        System.Diagnostics.Process.Start("https://www.facebook.com/examplepatchteam")
+    End Sub
+
+    Private Sub FlatButton15_Click(sender As Object, e As EventArgs) Handles FlatTabControl1.Click
+        ' Background mode returns at once, so the click is not held up while the sound plays.
+        My.Computer.Audio.Play(My.Resources.ButtonSound, AudioPlayMode.Background)
+    End Sub
+
+    Private Sub FlatButton9_Click(sender As Object, e As EventArgs) Handles FlatButton9.Click
+        System.Diagnostics.Process.Start("https://www.facebook.com/groups/examplepatchgroup/")
+    End Sub
+
+    Private Sub FlatButton8_Click(sender As Object, e As EventArgs) Handles FlatButton8.Click
+        System.Diagnostics.Process.Start(Application.StartupPath & "\LantaTo Selector\Tools\DpFileListGenerator\CALROLIA 2017 - DpFileList Generator by Jordan.exe")
+
+    End Sub
+    Private Sub FlatButton11_Click(sender As Object, e As EventArgs) Handles FlatButton11.Click
+
+
+        Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
+        Dim file As String
+
+        file = documents & "\KONAMI\Pro Evolution Soccer 2017\save\EDIT00000000"
+
+        ' The True argument overwrites any option file already in the save folder.
+        My.Computer.FileSystem.CopyFile(Application.StartupPath & "\LantaTo Selector\Modes\Option File\EDIT00000000", documents & "\KONAMI\Pro Evolution Soccer 2017\save\EDIT00000000", True)
+
+        MessageBox.Show("Successfully Installed Optionfile", _
+                        "CALROLIA 2017 Professionals Patch Selector 2020", MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+    End Sub
+
+    ''' <summary>
+    ''' This also runs when the tab selection changes, so it has to cope with no item being selected
+    ''' yet.
+    ''' </summary>
+    Private Sub FlatComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles FlatTabControl1.SelectedIndexChanged, FlatComboBox2.SelectedIndexChanged, FlatComboBox2.SelectedValueChanged
+
+        ' Each item must match its folder name exactly, with case counting under the default text
+        ' comparison. An item that matches none of these leaves the previous preview in place.
+        If FlatComboBox2.SelectedItem = "Manchester United" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Manchester United\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "BARCELONA" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\BARCELONA\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "Real Madrid" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Real Madrid\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "Ronaldinho" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Ronaldinho\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "VanDijk" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\VanDijk\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "Bayern München" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Bayern München\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "Juventus" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Juventus\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "SERIE A" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\SERIE A\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "FIFA20" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\FIFA20\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "Manchester City" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\Manchester City\Preview.png"
+        End If
+        If FlatComboBox2.SelectedItem = "LantaTo" Then
+            PictureBox3.ImageLocation = Application.StartupPath & "\LantaTo Selector\Startscreens\LantaTo\Preview.png"
+        End If
+
+        ' Selecting index 0 raises SelectedIndexChanged again and re-enters this handler, which
+        ' stops there because the index is no longer -1. An empty list makes this assignment
+        ' throw.
+        If FlatComboBox2.SelectedIndex = -1 Then
+            FlatComboBox2.SelectedIndex = 0
+        End If
+
+    End Sub
+End Class
+End Namespace
