@@ -8,7 +8,7 @@ Imports System.IO
 Imports System.IO.IsolatedStorage
 
 
-Namespace DordaFen
+Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,71 +1,71 @@
-Namespace DordaFen
+Namespace LantaTo_Patch_Selector
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents FormSkin1 As DordaFen.FormSkin
-    Friend WithEvents FlatMini1 As DordaFen.FlatMini
-    Friend WithEvents FlatMax1 As DordaFen.FlatMax
-    Friend WithEvents FlatClose1 As DordaFen.FlatClose
-    Friend WithEvents FlatStatusBar1 As DordaFen.FlatStatusBar
-    Friend WithEvents FlatTabControl1 As DordaFen.FlatTabControl
+    Friend WithEvents FormSkin1 As LantaTo_Patch_Selector.FormSkin
+    Friend WithEvents FlatMini1 As LantaTo_Patch_Selector.FlatMini
+    Friend WithEvents FlatMax1 As LantaTo_Patch_Selector.FlatMax
+    Friend WithEvents FlatClose1 As LantaTo_Patch_Selector.FlatClose
+    Friend WithEvents FlatStatusBar1 As LantaTo_Patch_Selector.FlatStatusBar
+    Friend WithEvents FlatTabControl1 As LantaTo_Patch_Selector.FlatTabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents FlatButton2 As DordaFen.FlatButton
+    Friend WithEvents FlatButton2 As LantaTo_Patch_Selector.FlatButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents FlatButton6 As DordaFen.FlatButton
-    Friend WithEvents FlatButton7 As DordaFen.FlatButton
-    Friend WithEvents FlatButton11 As DordaFen.FlatButton
-    Friend WithEvents FlatButton10 As DordaFen.FlatButton
-    Friend WithEvents FlatButton9 As DordaFen.FlatButton
-    Friend WithEvents FlatButton8 As DordaFen.FlatButton
-    Friend WithEvents FlatButton12 As DordaFen.FlatButton
+    Friend WithEvents FlatButton6 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton7 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton11 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton10 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton9 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton8 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton12 As LantaTo_Patch_Selector.FlatButton
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
-    Friend WithEvents FlatButton15 As DordaFen.FlatButton
+    Friend WithEvents FlatButton15 As LantaTo_Patch_Selector.FlatButton
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents FlatButton16 As DordaFen.FlatButton
-    Friend WithEvents FlatComboBox2 As DordaFen.FlatComboBox
+    Friend WithEvents FlatButton16 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatComboBox2 As LantaTo_Patch_Selector.FlatComboBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents FlatButton23 As DordaFen.FlatButton
-    Friend WithEvents FlatButton18 As DordaFen.FlatButton
+    Friend WithEvents FlatButton23 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton18 As LantaTo_Patch_Selector.FlatButton
     Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
-    Friend WithEvents FlatTabControl2 As DordaFen.FlatTabControl
+    Friend WithEvents FlatTabControl2 As LantaTo_Patch_Selector.FlatTabControl
     Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
-    Friend WithEvents FlatButton24 As DordaFen.FlatButton
-    Friend WithEvents FlatComboBox4 As DordaFen.FlatComboBox
+    Friend WithEvents FlatButton24 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatComboBox4 As LantaTo_Patch_Selector.FlatComboBox
     Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
     Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
-    Friend WithEvents FlatButton25 As DordaFen.FlatButton
-    Friend WithEvents FlatComboBox5 As DordaFen.FlatComboBox
+    Friend WithEvents FlatButton25 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatComboBox5 As LantaTo_Patch_Selector.FlatComboBox
     Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
     Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
     Private WithEvents TabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents FlatButton13 As DordaFen.FlatButton
-    Friend WithEvents FlatButton14 As DordaFen.FlatButton
-    Friend WithEvents FlatButton19 As DordaFen.FlatButton
-    Friend WithEvents FlatButton26 As DordaFen.FlatButton
-    Friend WithEvents FlatButton27 As DordaFen.FlatButton
-    Friend WithEvents FlatButton28 As DordaFen.FlatButton
-    Friend WithEvents FlatButton30 As DordaFen.FlatButton
-    Friend WithEvents FlatButton32 As DordaFen.FlatButton
-    Friend WithEvents FlatButton33 As DordaFen.FlatButton
-    Friend WithEvents FlatButton37 As DordaFen.FlatButton
-    Friend WithEvents FlatButton38 As DordaFen.FlatButton
-    Friend WithEvents FlatButton31 As DordaFen.FlatButton
-    Friend WithEvents FlatButton34 As DordaFen.FlatButton
-    Friend WithEvents FlatButton29 As DordaFen.FlatButton
-    Friend WithEvents FlatButton35 As DordaFen.FlatButton
+    Friend WithEvents FlatButton13 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton14 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton19 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton26 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton27 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton28 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton30 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton32 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton33 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton37 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton38 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton31 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton34 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton29 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents FlatButton35 As LantaTo_Patch_Selector.FlatButton
     Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
-    Friend WithEvents FlatButton21 As DordaFen.FlatButton
-    Friend WithEvents RadioButton1 As DordaFen.RadioButton
-    Friend WithEvents RadioButton2 As DordaFen.RadioButton
+    Friend WithEvents FlatButton21 As LantaTo_Patch_Selector.FlatButton
+    Friend WithEvents RadioButton1 As LantaTo_Patch_Selector.RadioButton
+    Friend WithEvents RadioButton2 As LantaTo_Patch_Selector.RadioButton
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
 End Class
 End Namespace

@@ -1,4 +1,4 @@
-Namespace DordaFen
+Namespace LantaTo_Patch_Selector
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

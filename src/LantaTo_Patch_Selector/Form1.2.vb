@@ -4,10 +4,6 @@ Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents FlatComboBox1 As FlatComboBox
-    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents FlatComboBox3 As FlatComboBox
-    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
 
     ''' <summary>
     ''' Runs on list changes and on tab switches, so opening the tab also refreshes the coach

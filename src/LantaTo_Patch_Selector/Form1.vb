@@ -4,9 +4,6 @@ Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents FlatComboBox2 As FlatComboBox
-    Friend WithEvents RadioButton1 As RadioButton
-    Friend WithEvents RadioButton2 As RadioButton
 
 #Region "CALROLIA2017.exe crowd enable/disable methods"
 
@@ -16,13 +13,6 @@ Partial Public Class Form1
     ''' as long as its Find array. RLD and RLE must stay in separate pairs, because different
     ''' buttons apply each.
     ''' </summary>
-    Private Shared ReadOnly FindHexRLD() As Byte
-
-    Private Shared ReadOnly ReplaceHexRLD() As Byte
-
-    Private Shared ReadOnly FindHexRLE() As Byte
-
-    Private Shared ReadOnly ReplaceHexRLE() As Byte
 
 #End Region
 
