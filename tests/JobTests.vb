@@ -215,11 +215,11 @@ Public Class JobTests
         Game.Click(form.FlatMini1)
         Assert.That(form.WindowState, [Is].EqualTo(FormWindowState.Minimized))
         form.WindowState = FormWindowState.Normal
+        Dim start As Drawing.Rectangle = form.Bounds
         Game.Click(form.FlatMax1)
-        Assert.That(form.WindowState, [Is].EqualTo(FormWindowState.Maximized))
+        Assert.That(form.Bounds, [Is].EqualTo(Screen.FromControl(form).WorkingArea))
         Game.Click(form.FlatMax1)
-        Assert.That(form.WindowState, [Is].EqualTo(FormWindowState.Normal))
-        Dim start As Drawing.Point = form.Location
+        Assert.That(form.Bounds, [Is].EqualTo(start))
         Game.Raise(form.FormSkin1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 100, 10, 0))
         Game.Raise(form.FormSkin1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 130, 25, 0))
         Game.Raise(form.FormSkin1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 130, 25, 0))

@@ -32,7 +32,7 @@ Public Class FormSkin
 
     Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
         MyBase.OnMouseDown(e)
-        Dragging = InHeader(e) AndAlso FindForm().WindowState = FormWindowState.Normal
+        Dragging = InHeader(e)
         DragOffset = e.Location
     End Sub
 
@@ -106,8 +106,21 @@ End Class
 Public Class FlatMax
     Inherits FlatWindowButton
 
+    Private Shared ReadOnly NormalBounds As New Dictionary(Of Form, Rectangle)
+
+    ''' <summary>
+    ''' Fills the form's screen with it, or gives it back its bounds. Mono's X11 backend reports a
+    ''' maximized window as Normal and then ignores a change to Normal, so the bounds are set here.
+    ''' </summary>
     Friend Shared Sub Toggle(form As Form)
-        form.WindowState = If(form.WindowState = FormWindowState.Maximized, FormWindowState.Normal, FormWindowState.Maximized)
+        Dim normal As Rectangle
+        If NormalBounds.TryGetValue(form, normal) Then
+            NormalBounds.Remove(form)
+            form.Bounds = normal
+        Else
+            NormalBounds(form) = form.Bounds
+            form.Bounds = Screen.FromControl(form).WorkingArea
+        End If
     End Sub
 
     Protected Overrides Sub DrawGlyph(g As Graphics, pen As Pen, r As Rectangle)
