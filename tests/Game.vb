@@ -53,9 +53,6 @@ Public Module Game
     End Sub
 
     Public Function Open(Of T As {Form, New})() As T
-        ' Form1's update check leaves its response open, as once a run does no harm; with the
-        ' default limit of two connections a host, a third answered check in one run would wait.
-        Net.ServicePointManager.DefaultConnectionLimit = 100
         Dim form As New T()
         form.Show()
         Application.DoEvents()

@@ -31,15 +31,14 @@ Public Class JobTests
         Assert.That(String.Join(" | ", shown), [Is].EqualTo(tabs))
     End Sub
 
-    <TestCase(".1", "PictureBox8")>
-    <TestCase("", "PictureBox9")>
+    <TestCase("1.0.0.1", "PictureBox8")>
+    <TestCase("1.0.0.0" & vbCrLf, "PictureBox9")>
     <TestCase(Nothing, "PictureBox5")>
-    Public Sub UpdateCheckShowsTheServedVersionAndItsPicture(suffix As String, picture As String)
+    Public Sub UpdateCheckShowsTheServedVersionAndItsPicture(served As String, picture As String)
         Const Version As String = "1.0.0.0"
-        Dim served As String = Version & suffix
         Dim server As New HttpListener()
         server.Prefixes.Add("http://updates.example:80/")
-        If suffix IsNot Nothing Then
+        If served IsNot Nothing Then
             server.Start()
             Dim answer As New Threading.Thread(
                 Sub()
@@ -56,7 +55,7 @@ Public Class JobTests
         Try
             Dim form As Form1 = Game.Open(Of Form1)()
             Assert.That(form.FlatLabel5.Text, [Is].EqualTo(Version))
-            If suffix IsNot Nothing Then Assert.That(form.FlatLabel6.Text, [Is].EqualTo(served))
+            If served IsNot Nothing Then Assert.That(form.FlatLabel6.Text, [Is].EqualTo(served))
             For Each box As PictureBox In {form.PictureBox5, form.PictureBox8, form.PictureBox9}
                 Assert.That(box.Visible, [Is].EqualTo(box.Name = picture), box.Name)
             Next

@@ -25,8 +25,8 @@ Partial Public Class Form1
     Private Shared ReadOnly ReplaceHexRLE As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
 
     ''' <summary>
-    ''' Any exception from the request, the read or the ping lands in the Catch block and shows
-    ''' PictureBox5 instead of a version indicator.
+    ''' Any exception from the request, the read, the ping or a served text that is no version
+    ''' lands in the Catch block and shows PictureBox5 instead of a version indicator.
     ''' </summary>
     Public Sub checkforupdates()
 
@@ -36,15 +36,17 @@ Partial Public Class Form1
             Dim response As HttpWebResponse = request.GetResponse()
             Dim strm As StreamReader = New StreamReader(response.GetResponseStream)
             Dim webversion As String = strm.ReadToEnd
+            strm.Close()
+            response.Close()
             Dim appversion As String = Application.ProductVersion
             FlatLabel5.Text = appversion.ToString
             FlatLabel6.Text = webversion.ToString
-            ' The indicators show only when this ping succeeds. If the web version sorts below the
-            ' local one, neither picture is shown.
+            ' The indicators show only when this ping succeeds. The versions are compared by their
+            ' numbers, and if the web version is below the local one, neither picture is shown.
             If My.Computer.Network.Ping("www.google.com") Then
-                If FlatLabel6.Text > FlatLabel5.Text Then
+                If Version.Parse(webversion.Trim()) > Version.Parse(appversion) Then
                     PictureBox8.Show()
-                ElseIf FlatLabel6.Text = FlatLabel5.Text Then
+                ElseIf Version.Parse(webversion.Trim()) = Version.Parse(appversion) Then
                     PictureBox9.Show()
                 End If
             End If
