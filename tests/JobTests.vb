@@ -91,7 +91,8 @@ Public Class JobTests
         Assert.That(Game.Click(form.FlatButton3), [Is].EqualTo({"Successfully Changed Master League Coach Face"}))
         Assert.That(Game.Read("download\09LantaTo_MLCoach.cpk"), [Is].EqualTo(Selector & "ML Coach\A.Conti\09LantaTo_MLCoach.cpk"))
         form.FlatComboBox1.SelectedItem = "Tuchel"
-        Assert.That(Game.Read("download\09LantaTo_MLCoach.cpk"), [Is].EqualTo(Selector & "ML Coach\Tuchel\09LantaTo_MLCoach.cpk"))
+        Assert.That(form.PictureBox2.ImageLocation, [Is].EqualTo(Game.Dir & "\LantaTo Selector\ML Coach\Tuchel\Preview.png"))
+        Assert.That(Game.Read("download\09LantaTo_MLCoach.cpk"), [Is].EqualTo(Selector & "ML Coach\A.Conti\09LantaTo_MLCoach.cpk"))
     End Sub
 
     <Test>

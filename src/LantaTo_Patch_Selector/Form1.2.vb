@@ -26,8 +26,8 @@ Partial Public Class Form1
         If FlatComboBox1.SelectedItem = "Diego Simeone" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Diego Simeone\Preview.png"
         If FlatComboBox1.SelectedItem = "Pochettino" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Pochettino\Preview.png"
         If FlatComboBox1.SelectedItem = "Santo" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Santo\Preview.png"
-        If FlatComboBox1.SelectedItem = "Tuchel" Then My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\ML Coach\Tuchel\09LantaTo_MLCoach.cpk", Application.StartupPath + "\download\09LantaTo_MLCoach.cpk", True)
-        If FlatComboBox1.SelectedItem = "lnzaghi" Then My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\ML Coach\lnzaghi\09LantaTo_MLCoach.cpk", Application.StartupPath + "\download\09LantaTo_MLCoach.cpk", True)
+        If FlatComboBox1.SelectedItem = "Tuchel" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Tuchel\Preview.png"
+        If FlatComboBox1.SelectedItem = "lnzaghi" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\lnzaghi\Preview.png"
         If FlatComboBox1.SelectedItem = "Renie Welier" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Renie Welier\Preview.png"
         If FlatComboBox1.SelectedItem = "P.Carteron" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\P.Carteron\Preview.png"
         If FlatComboBox1.SelectedItem = "Erik Ten Hag" Then PictureBox2.ImageLocation = Application.StartupPath + "\LantaTo Selector\ML Coach\Erik Ten Hag\Preview.png"
