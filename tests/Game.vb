@@ -32,9 +32,9 @@ Public Module Game
         Process.Start("chmod", "+x """ & PathOf(name) & """").WaitForExit()
     End Sub
 
-    Public Function WaitForStart() As String
+    Public Function WaitForStart(Optional name As String = "started.txt") As String
         For i As Integer = 1 To 100
-            If Read("started.txt") IsNot Nothing Then Return Read("started.txt")
+            If Read(name) IsNot Nothing Then Return Read(name)
             Threading.Thread.Sleep(100)
         Next
         Return Nothing
@@ -65,6 +65,17 @@ Public Module Game
             control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
         Catch ex As TargetInvocationException
             ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    ''' <summary>Clicks a control with a folder of the game folder as the current directory, as from a shortcut.</summary>
+    Public Sub ClickFrom(folder As String, control As Control)
+        Directory.CreateDirectory(PathOf(folder))
+        Environment.CurrentDirectory = PathOf(folder)
+        Try
+            Click(control)
+        Finally
+            Environment.CurrentDirectory = Dir
         End Try
     End Sub
 

@@ -65,10 +65,10 @@ Public Class JobTests
     End Sub
 
     <Test>
-    Public Sub PlayStartsTheGame()
+    Public Sub PlayStartsTheGameWhenStartedFromAnotherFolder()
         Game.PutProgram("CALROLIA2017.exe")
-        Game.Click(Game.Open(Of Form1)().FlatButton2)
-        Assert.That(Game.WaitForStart(), Does.Contain("CALROLIA2017.exe"))
+        Game.ClickFrom("home", Game.Open(Of Form1)().FlatButton2)
+        Assert.That(Game.WaitForStart("home\started.txt"), Does.Contain("CALROLIA2017.exe"))
     End Sub
 
     <Test>
@@ -239,9 +239,9 @@ Public Class JobTests
     End Sub
 
     <Test>
-    Public Sub OfflineSelectorRunsTheGame()
+    Public Sub OfflineSelectorRunsTheGameWhenStartedFromAnotherFolder()
         Game.PutProgram("CALROLIA2017.exe")
-        Game.Click(Game.Open(Of Form2)().FlatButton4)
-        Assert.That(Game.WaitForStart(), Does.Contain("CALROLIA2017.exe"))
+        Game.ClickFrom("home", Game.Open(Of Form2)().FlatButton4)
+        Assert.That(Game.WaitForStart("home\started.txt"), Does.Contain("CALROLIA2017.exe"))
     End Sub
 End Class

@@ -92,13 +92,11 @@ Partial Public Class Form1
         Return True
     End Function
     Private Sub FlatButton2_Click(sender As Object, e As EventArgs) Handles FlatButton2.Click
-        ' A bare file name resolves against the process working directory, which can differ from
-        ' Application.StartupPath.
-        System.Diagnostics.Process.Start("CALROLIA2017.exe")
+        System.Diagnostics.Process.Start(Application.StartupPath & "\CALROLIA2017.exe")
     End Sub
 
     Private Sub FlatButton3_Click(sender As Object, e As EventArgs)
-        System.Diagnostics.Process.Start("Settings.exe")
+        System.Diagnostics.Process.Start(Application.StartupPath & "\Settings.exe")
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

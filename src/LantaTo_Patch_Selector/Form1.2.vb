@@ -102,23 +102,21 @@ Partial Public Class Form1
     End Sub
 
     Private Sub FlatButton44_Click(sender As Object, e As EventArgs)
-        ' "sider.ini" is a relative path, so it resolves against the process's current directory,
-        ' not Application.StartupPath. A missing file throws FileNotFoundException before anything
-        ' is written.
-        Dim txt As String = IO.File.ReadAllText("sider.ini")
+        ' A missing sider.ini throws FileNotFoundException before anything is written.
+        Dim txt As String = IO.File.ReadAllText(Application.StartupPath + "\sider.ini")
         ' The match is exact text, spaces included. A line written as "enabled=0", or one already
         ' set to 1, leaves the text unchanged, and the file is still rewritten. Every occurrence
         ' is replaced, not just the first.
         txt = txt.Replace("lookup-cache.enabled = 0", "lookup-cache.enabled = 1")
-        IO.File.WriteAllText("sider.ini", txt)
+        IO.File.WriteAllText(Application.StartupPath + "\sider.ini", txt)
     End Sub
 
     Private Sub FlatButton43_Click(sender As Object, e As EventArgs)
-        Dim txt As String = IO.File.ReadAllText("sider.ini")
+        Dim txt As String = IO.File.ReadAllText(Application.StartupPath + "\sider.ini")
         ' This is the exact inverse of the enabling handler, with the same spacing rule: only the
         ' literal "lookup-cache.enabled = 1" is switched to 0.
         txt = txt.Replace("lookup-cache.enabled = 1", "lookup-cache.enabled = 0")
-        IO.File.WriteAllText("sider.ini", txt)
+        IO.File.WriteAllText(Application.StartupPath + "\sider.ini", txt)
     End Sub
 
 

@@ -15,8 +15,7 @@ Public Class Form2
     End Sub
 
     Private Sub FlatButton4_Click(sender As Object, e As EventArgs) Handles FlatButton4.Click
-        ' Relative name resolves against the current working directory, not StartupPath.
-        Process.Start("CALROLIA2017.exe")
+        Process.Start(Application.StartupPath & "\CALROLIA2017.exe")
     End Sub
 
 End Class
