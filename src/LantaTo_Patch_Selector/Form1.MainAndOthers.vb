@@ -62,7 +62,7 @@ Partial Public Class Form1
         checkforupdates()
     End Sub
 
-    Private Shared Function DPRLD(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
+    Private Shared Function MatchesFindHexRLD(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
         ' Checking the bounds first keeps the loop from indexing past the end. For example, with a
         ' 10-byte sequence and a 6-byte pattern, position 5 gives 11 > 10 and returns False, while
         ' position 4 checks bytes 4 to 9.
@@ -77,7 +77,7 @@ Partial Public Class Form1
         Next i
         Return True
     End Function
-    Private Shared Function DPRLE(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
+    Private Shared Function MatchesFindHexRLE(ByVal sequence As Byte(), ByVal position As Integer) As Boolean
         ' Checking the bounds first keeps the loop from indexing past the end, so a position too
         ' close to the end returns False.
         If position + FindHexRLE.Length > sequence.Length Then
@@ -111,7 +111,7 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start("https://www.facebook.com/examplepatchteam")
     End Sub
 
-    Private Sub FlatButton15_Click(sender As Object, e As EventArgs) Handles FlatTabControl1.Click
+    Private Sub FlatTabControl1_Click(sender As Object, e As EventArgs) Handles FlatTabControl1.Click
         ' Background mode returns at once, so the click is not held up while the sound plays.
         My.Computer.Audio.Play(My.Resources.ButtonSound, AudioPlayMode.Background)
     End Sub

@@ -106,7 +106,7 @@ Partial Public Class Form1
 
 #Region "Stadium Crowd"
 
-    Private Sub FlatButton14_Click_1(sender As Object, e As EventArgs) Handles FlatButton14.Click
+    Private Sub FlatButton14_Click(sender As Object, e As EventArgs) Handles FlatButton14.Click
         ' CopyDirectory with overwrite merges the source folder into the patch folder. Files with
         ' the same path are replaced, and files that exist only in the destination stay.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\LantaTo Selector\MISC\Stadium Crowd", Application.StartupPath + "\LantaTo Patch\", True)
@@ -122,11 +122,11 @@ Partial Public Class Form1
         ' while CALROLIA2017.exe is running, because Windows keeps a running program's file open.
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
-        ' Scans every offset, so every place where DPRLD reports a match is patched, not just the
-        ' first. The index moves on by one, so bytes just written are tested again on the next
-        ' passes.
+        ' Scans every offset, so every place where MatchesFindHexRLD reports a match is patched,
+        ' not just the first. The index moves on by one, so bytes just written are tested again on
+        ' the next passes.
         For i As Integer = 0 To fileContent.Length - 1
-            If Not DPRLD(fileContent, i) Then Continue For
+            If Not MatchesFindHexRLD(fileContent, i) Then Continue For
             ' Writes FindHexRLD.Length bytes from ReplaceHexRLD starting at i. ReplaceHexRLD
             ' therefore needs at least that many entries.
             For x As Integer = 0 To FindHexRLD.Length - 1
@@ -163,10 +163,10 @@ Partial Public Class Form1
 
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
-        ' Same scan and overwrite as FlatButton19, but with the RLE pair. Every offset where DPRLE
-        ' reports a match gets the first FindHexRLE.Length bytes of ReplaceHexRLE.
+        ' Same scan and overwrite as FlatButton19, but with the RLE pair. Every offset where
+        ' MatchesFindHexRLE reports a match gets the first FindHexRLE.Length bytes of ReplaceHexRLE.
         For i As Integer = 0 To fileContent.Length - 1
-            If Not DPRLE(fileContent, i) Then Continue For
+            If Not MatchesFindHexRLE(fileContent, i) Then Continue For
             ' ReplaceHexRLE must hold at least FindHexRLE.Length entries, or this loop indexes
             ' past its end.
             For x As Integer = 0 To FindHexRLE.Length - 1
@@ -209,7 +209,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub FlatButton15_Click_1(sender As Object, e As EventArgs) Handles FlatButton15.Click
+    Private Sub FlatButton15_Click(sender As Object, e As EventArgs) Handles FlatButton15.Click
         MessageBox.Show("Successfully Applied Changes", "CALROLIA 2017 Professionals Patch Selector 2020", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class Form1
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
         For i As Integer = 0 To fileContent.Length - 1
-            If Not DPRLD(fileContent, i) Then Continue For
+            If Not MatchesFindHexRLD(fileContent, i) Then Continue For
             For x As Integer = 0 To FindHexRLD.Length - 1
                 fileContent(i + x) = ReplaceHexRLD(x)
             Next
@@ -251,7 +251,7 @@ Partial Public Class Form1
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
         For i As Integer = 0 To fileContent.Length - 1
-            If Not DPRLE(fileContent, i) Then Continue For
+            If Not MatchesFindHexRLE(fileContent, i) Then Continue For
             For x As Integer = 0 To FindHexRLE.Length - 1
                 fileContent(i + x) = ReplaceHexRLE(x)
             Next

@@ -10,7 +10,7 @@ Public Class Form2
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath & "\LantaTo Selector\Modes\Offline\Original", Application.StartupPath, True)
         MessageBox.Show("Successfully Switched To Offline Mode", "LantaTo Patch Selector 2017", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
-    Private Sub FlatButton5_Click(sender As Object, e As EventArgs) Handles FlatButton4.MouseHover, FlatButton3.MouseHover
+    Private Sub FlatButton4_MouseHover(sender As Object, e As EventArgs) Handles FlatButton4.MouseHover, FlatButton3.MouseHover
         My.Computer.Audio.Play(My.Resources.ButtonSound, AudioPlayMode.Background)
     End Sub
 
