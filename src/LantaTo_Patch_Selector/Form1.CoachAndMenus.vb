@@ -1,5 +1,3 @@
-Imports System.IO
-Imports System.Drawing.Drawing2D
 Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -1,28 +1,11 @@
 Option Explicit On
-Imports System.Runtime.InteropServices
-Imports System.ComponentModel
-Imports System.Media
-Imports Microsoft.Win32
 Imports System.Net
 Imports System.IO
-Imports System.IO.IsolatedStorage
 
 
 Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
-
-    Private Shared ReadOnly FindHexRLD As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
-
-    Private Shared ReadOnly ReplaceHexRLD As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
-
-    ''' <summary>
-    ''' This pattern holds the same bytes as ReplaceHexRLD, and ReplaceHexRLE holds the same bytes
-    ''' as FindHexRLD, so each pair swaps the other's bytes back.
-    ''' </summary>
-    Private Shared ReadOnly FindHexRLE As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
-
-    Private Shared ReadOnly ReplaceHexRLE As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
 
     ''' <summary>
     ''' Any exception from the request, the read, the ping or a served text that is no version
@@ -39,8 +22,8 @@ Partial Public Class Form1
             strm.Close()
             response.Close()
             Dim appversion As String = Application.ProductVersion
-            FlatLabel5.Text = appversion.ToString
-            FlatLabel6.Text = webversion.ToString
+            FlatLabel5.Text = appversion
+            FlatLabel6.Text = webversion
             ' The indicators show only when this ping succeeds. The versions are compared by their
             ' numbers, and if the web version is below the local one, neither picture is shown.
             If My.Computer.Network.Ping("www.google.com") Then
@@ -69,8 +52,7 @@ Partial Public Class Form1
         If position + FindHexRLD.Length > sequence.Length Then
             Return False
         End If
-        Dim i As Integer = 0
-        For i = 0 To FindHexRLD.Length - 1 Step +1
+        For i As Integer = 0 To FindHexRLD.Length - 1
             If Not FindHexRLD(i) = sequence(position + i) Then
                 Return False
             End If
@@ -83,8 +65,7 @@ Partial Public Class Form1
         If position + FindHexRLE.Length > sequence.Length Then
             Return False
         End If
-        Dim i As Integer = 0
-        For i = 0 To FindHexRLE.Length - 1 Step +1
+        For i As Integer = 0 To FindHexRLE.Length - 1
             If Not FindHexRLE(i) = sequence(position + i) Then
                 Return False
             End If
@@ -128,9 +109,6 @@ Partial Public Class Form1
 
 
         Dim documents As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-        Dim file As String
-
-        file = documents & "\KONAMI\Pro Evolution Soccer 2017\save\EDIT00000000"
 
         ' The True argument overwrites any option file already in the save folder.
         My.Computer.FileSystem.CopyFile(Application.StartupPath & "\LantaTo Selector\Modes\Option File\EDIT00000000", documents & "\KONAMI\Pro Evolution Soccer 2017\save\EDIT00000000", True)

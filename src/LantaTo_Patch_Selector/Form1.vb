@@ -1,5 +1,3 @@
-Imports System.IO
-
 Namespace LantaTo_Patch_Selector
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
@@ -13,6 +11,17 @@ Partial Public Class Form1
     ''' as long as its Find array. RLD and RLE must stay in separate pairs, because different
     ''' buttons apply each.
     ''' </summary>
+    Private Shared ReadOnly FindHexRLD As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
+
+    Private Shared ReadOnly ReplaceHexRLD As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
+
+    ''' <summary>
+    ''' This pattern holds the same bytes as ReplaceHexRLD, and ReplaceHexRLE holds the same bytes
+    ''' as FindHexRLD, so each pair swaps the other's bytes back.
+    ''' </summary>
+    Private Shared ReadOnly FindHexRLE As Byte() = New Byte() {&H6E, &H64, &H2E, &H75, &H73, &H6D}
+
+    Private Shared ReadOnly ReplaceHexRLE As Byte() = New Byte() {&H68, &H64, &H2E, &H75, &H73, &H6D}
 
 #End Region
 
@@ -21,43 +30,43 @@ Partial Public Class Form1
         ' Each branch compares the selected item with a fixed folder name under Startscreens.
         ' Adding a start screen needs both a list entry and a folder with exactly the same
         ' spelling.
-        If FlatComboBox2.SelectedItem = ("Manchester United") Then
+        If FlatComboBox2.SelectedItem = "Manchester United" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Manchester United\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("BARCELONA") Then
+        If FlatComboBox2.SelectedItem = "BARCELONA" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\BARCELONA\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("Real Madrid") Then
+        If FlatComboBox2.SelectedItem = "Real Madrid" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Real Madrid\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("Ronaldinho") Then
+        If FlatComboBox2.SelectedItem = "Ronaldinho" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Ronaldinho\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("VanDijk") Then
+        If FlatComboBox2.SelectedItem = "VanDijk" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\VanDijk\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("Bayern München") Then
+        If FlatComboBox2.SelectedItem = "Bayern München" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Bayern München\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("Juventus") Then
+        If FlatComboBox2.SelectedItem = "Juventus" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Juventus\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("SERIE A") Then
+        If FlatComboBox2.SelectedItem = "SERIE A" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\SERIE A\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("FIFA20") Then
+        If FlatComboBox2.SelectedItem = "FIFA20" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\FIFA20\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
-        If FlatComboBox2.SelectedItem = ("Manchester City") Then
+        If FlatComboBox2.SelectedItem = "Manchester City" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\Manchester City\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
 
-        If FlatComboBox2.SelectedItem = ("LantaTo") Then
+        If FlatComboBox2.SelectedItem = "LantaTo" Then
             My.Computer.FileSystem.CopyFile(Application.StartupPath + "\LantaTo Selector\Startscreens\LantaTo\titlePressStart_calrolia.bin", Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin", True)
         End If
         ' "Custom" copies nothing. It removes the start screen file from the patch folder, so that
         ' no bundled screen stays in that slot.
-        If FlatComboBox2.SelectedItem = ("Custom") Then
+        If FlatComboBox2.SelectedItem = "Custom" Then
             Dim filepath As String
             filepath = Application.StartupPath + "\LantaTo Patch\common\menu\general\titlePressStart_tex\titlePressStart_calrolia.bin"
             ' Dir returns an empty string when no file matches, so deletion is attempted only if
@@ -116,8 +125,6 @@ Partial Public Class Form1
 #Region "Stadium Crowd And Ultimate Hack Logo"
 
     Private Sub FlatButton19_Click(sender As Object, e As EventArgs) Handles FlatButton19.Click
-        Dim OUTDIR = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
-
         ' The whole executable is held in memory and written back in one piece. Writing fails
         ' while CALROLIA2017.exe is running, because Windows keeps a running program's file open.
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
@@ -136,8 +143,6 @@ Partial Public Class Form1
 
         If System.IO.File.Exists(Application.StartupPath + "\CALROLIA2017.exe") Then
             System.IO.File.WriteAllBytes(Application.StartupPath + "\CALROLIA2017.exe", fileContent)
-        Else
-
         End If
 
     End Sub
@@ -159,8 +164,6 @@ Partial Public Class Form1
 #End Region
 #Region "RELOAD"
     Private Sub FlatButton26_Click(sender As Object, e As EventArgs) Handles FlatButton26.Click
-        Dim OUTDIR = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
-
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
         ' Same scan and overwrite as FlatButton19, but with the RLE pair. Every offset where
@@ -176,8 +179,6 @@ Partial Public Class Form1
 
         If System.IO.File.Exists(Application.StartupPath + "\CALROLIA2017.exe") Then
             System.IO.File.WriteAllBytes(Application.StartupPath + "\CALROLIA2017.exe", fileContent)
-        Else
-
         End If
 
     End Sub
@@ -221,8 +222,6 @@ Partial Public Class Form1
         ' throws.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\LantaTo Selector\MISC\AntiLag\ON", Application.StartupPath + "\download", True)
 
-        Dim OUTDIR = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
-
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
         For i As Integer = 0 To fileContent.Length - 1
@@ -234,8 +233,6 @@ Partial Public Class Form1
 
         If System.IO.File.Exists(Application.StartupPath + "\CALROLIA2017.exe") Then
             System.IO.File.WriteAllBytes(Application.StartupPath + "\CALROLIA2017.exe", fileContent)
-        Else
-
         End If
         MessageBox.Show("Successfully Disabled Stadium Crowd" + Environment.NewLine + "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2020", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -245,8 +242,6 @@ Partial Public Class Form1
         ' FlatButton5.
         My.Computer.FileSystem.CopyDirectory(Application.StartupPath + "\LantaTo Selector\MISC\AntiLag\OFF", Application.StartupPath + "\download", True)
 
-
-        Dim OUTDIR = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
 
         Dim fileContent() As Byte = System.IO.File.ReadAllBytes(Application.StartupPath + "\CALROLIA2017.exe")
 
@@ -259,8 +254,6 @@ Partial Public Class Form1
 
         If System.IO.File.Exists(Application.StartupPath + "\CALROLIA2017.exe") Then
             System.IO.File.WriteAllBytes(Application.StartupPath + "\CALROLIA2017.exe", fileContent)
-        Else
-
         End If
         MessageBox.Show("Successfully Disabled Stadium Crowd" + Environment.NewLine + "Warning : Don't Close Sider.exe", "CALROLIA 2017 Professionals Patch Selector 2020", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
